@@ -20,6 +20,8 @@ Inherits System.Windows.Forms.Form
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        ' Under Mono a mouse selection can report the font of the run before it until it is selected again.
+        Me.R1.Select(Me.R1.SelectionStart, Me.R1.SelectionLength)
         ' SelectionFont is Nothing when the selection mixes fonts, so nothing is toggled.
         If Me.R1.SelectionFont Is Nothing Then
             Me.R1.Focus()
